@@ -1,0 +1,53 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.SectionReportModel
+Imports System.Data.OleDb
+
+Public Class SectionReport1
+    Dim subreport As New SectionReport2
+    Dim Test As Boolean = True
+    Dim connetionString As String = Nothing
+    Dim oledbCnn As OleDbConnection
+    Dim oledbAdapter As OleDbDataAdapter
+    Dim ds As New DataTable
+    Dim ds2 As New DataTable
+    Dim sql As String = Nothing
+    Dim i As Integer = 0
+    Dim dr6 As DataRow()
+    Dim subrpt6 As SectionReport
+
+    Private Sub SectionReport1_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
+        connetionString = "Provider=Microsoft.ACE.OLEDB.12.0;Password='';Data Source=D:\BRISABEX\VBTesting\Files\testdb.accdb;Persist Security Info=True"
+        sql = " Select * from Customers"
+        oledbCnn = New OleDb.OleDbConnection(connetionString)
+        oledbCnn.Open()
+        oledbAdapter = New OleDb.OleDbDataAdapter(sql, oledbCnn)
+        oledbAdapter.Fill(ds)
+        oledbAdapter.Dispose()
+        ' Replaces the designer data source, whose query returns no rows.
+        Me.DataSource = ds
+        oledbAdapter = New OleDb.OleDbDataAdapter("Select * From Products", oledbCnn)
+        ' Products load once here and each detail row filters them in memory, so the connection
+        ' can close afterwards.
+        oledbAdapter.Fill(ds2)
+        oledbAdapter.Dispose()
+        oledbCnn.Close()
+        subrpt6 = subreport
+    End Sub
+
+
+    Private Sub Detail_Format(sender As Object, e As EventArgs) Handles Detail.Format
+        dr6 = ds2.Select("SupplierID = " & txtSupplier1.Value.ToString)
+        ' Reassigned on every row because a row with no matching products sets Report to Nothing
+        ' below.
+        SubReport1.Report = subrpt6
+
+        If dr6.Length > 0 Then
+            SubReport1.Report.DataSource = dr6
+            SubReport1.Visible = True
+        Else
+            SubReport1.Report.DataSource = Nothing
+            ' Clearing Report drops the nested section for this customer.
+            SubReport1.Report = Nothing
+        End If
+    End Sub
+End Class
