@@ -20,23 +20,32 @@ Public Class SectionReport1
         sql = " Select * from Customers"
         oledbCnn = New OleDb.OleDbConnection(connetionString)
         oledbCnn.Open()
-        oledbAdapter = New OleDb.OleDbDataAdapter(sql, oledbCnn)
-        oledbAdapter.Fill(ds)
-        oledbAdapter.Dispose()
-        ' Replaces the designer data source, whose query returns no rows.
-        Me.DataSource = ds
-        oledbAdapter = New OleDb.OleDbDataAdapter("Select * From Products", oledbCnn)
-        ' Products load once here and each detail row filters them in memory, so the connection
-        ' can close afterwards.
-        oledbAdapter.Fill(ds2)
-        oledbAdapter.Dispose()
-        oledbCnn.Close()
+        Try
+            oledbAdapter = New OleDb.OleDbDataAdapter(sql, oledbCnn)
+            oledbAdapter.Fill(ds)
+            oledbAdapter.Dispose()
+            ' Replaces the designer data source, whose query returns no rows.
+            Me.DataSource = ds
+            oledbAdapter = New OleDb.OleDbDataAdapter("Select * From Products", oledbCnn)
+            ' Products load once here and each detail row filters them in memory, so the connection
+            ' can close afterwards.
+            oledbAdapter.Fill(ds2)
+            oledbAdapter.Dispose()
+        Finally
+            ' Also closes the connection when a Fill fails.
+            oledbCnn.Close()
+        End Try
         subrpt6 = subreport
     End Sub
 
 
     Private Sub Detail_Format(sender As Object, e As EventArgs) Handles Detail.Format
-        dr6 = ds2.Select("SupplierID = " & txtSupplier1.Value.ToString)
+        If String.IsNullOrEmpty(Convert.ToString(txtSupplier1.Value)) Then
+            ' A customer with no supplier has no products.
+            dr6 = New DataRow() {}
+        Else
+            dr6 = ds2.Select("SupplierID = " & txtSupplier1.Value.ToString)
+        End If
         ' Reassigned on every row because a row with no matching products sets Report to Nothing
         ' below.
         SubReport1.Report = subrpt6

@@ -4,7 +4,8 @@ Imports Xunit
 
 Public Class ReportTest
     ' Each customer prints with its ID and supplier, the products of that supplier beneath it and
-    ' no other's; Bottom-Dollar's supplier 9 has no products, so no nested section follows it.
+    ' no other's; Bottom-Dollar's supplier 9 has no products and Chop-suey has no supplier, so no
+    ' nested section follows either.
     <Fact>
     Public Sub ListsEachCustomerWithTheProductsOfItsSupplier()
         Dim report As New SectionReport1
@@ -25,6 +26,8 @@ Public Class ReportTest
             "     3         Aniseed Syrup   2",
             dashes,
             "Bottom-Dollar 3                         9",
+            dashes,
+            "Chop-suey    4",
             dashes, ""), Text.Encoding.UTF8.GetString(output.ToArray()))
     End Sub
 End Class
