@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 Public Class SectionReport1
     Dim subreport As New SectionReport2
     Dim Test As Boolean = True
-    Dim connetionString As String = Nothing
+    Dim connectionString As String = Nothing
     Dim oledbCnn As OleDbConnection
     Dim oledbAdapter As OleDbDataAdapter
     Dim ds As New DataTable
@@ -16,9 +16,9 @@ Public Class SectionReport1
     Dim subrpt6 As SectionReport
 
     Private Sub SectionReport1_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
-        connetionString = "Provider=Microsoft.ACE.OLEDB.12.0;Password='';Data Source=D:\BRISABEX\VBTesting\Files\testdb.accdb;Persist Security Info=True"
+        connectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Password='';Data Source=D:\BRISABEX\VBTesting\Files\testdb.accdb;Persist Security Info=True"
         sql = " Select * from Customers"
-        oledbCnn = New OleDb.OleDbConnection(connetionString)
+        oledbCnn = New OleDb.OleDbConnection(connectionString)
         oledbCnn.Open()
         Try
             oledbAdapter = New OleDb.OleDbDataAdapter(sql, oledbCnn)
