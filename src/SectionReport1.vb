@@ -8,11 +8,11 @@ Public Class SectionReport1
     Dim connectionString As String = Nothing
     Dim oledbCnn As OleDbConnection
     Dim oledbAdapter As OleDbDataAdapter
-    Dim ds As New DataTable
-    Dim ds2 As New DataTable
+    Dim customers As New DataTable
+    Dim products As New DataTable
     Dim sql As String = Nothing
     Dim i As Integer = 0
-    Dim dr6 As DataRow()
+    Dim productRows As DataRow()
     Dim subrpt6 As SectionReport
 
     Private Sub SectionReport1_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
@@ -22,14 +22,14 @@ Public Class SectionReport1
         oledbCnn.Open()
         Try
             oledbAdapter = New OleDb.OleDbDataAdapter(sql, oledbCnn)
-            oledbAdapter.Fill(ds)
+            oledbAdapter.Fill(customers)
             oledbAdapter.Dispose()
             ' Replaces the designer data source, whose query returns no rows.
-            Me.DataSource = ds
+            Me.DataSource = customers
             oledbAdapter = New OleDb.OleDbDataAdapter("Select * From Products", oledbCnn)
             ' Products load once here and each detail row filters them in memory, so the connection
             ' can close afterwards.
-            oledbAdapter.Fill(ds2)
+            oledbAdapter.Fill(products)
             oledbAdapter.Dispose()
         Finally
             ' Also closes the connection when a Fill fails.
@@ -42,16 +42,16 @@ Public Class SectionReport1
     Private Sub Detail_Format(sender As Object, e As EventArgs) Handles Detail.Format
         If String.IsNullOrEmpty(Convert.ToString(txtSupplier1.Value)) Then
             ' A customer with no supplier has no products.
-            dr6 = New DataRow() {}
+            productRows = New DataRow() {}
         Else
-            dr6 = ds2.Select("SupplierID = " & txtSupplier1.Value.ToString)
+            productRows = products.Select("SupplierID = " & txtSupplier1.Value.ToString)
         End If
         ' Reassigned on every row because a row with no matching products sets Report to Nothing
         ' below.
         SubReport1.Report = subrpt6
 
-        If dr6.Length > 0 Then
-            SubReport1.Report.DataSource = dr6
+        If productRows.Length > 0 Then
+            SubReport1.Report.DataSource = productRows
             SubReport1.Visible = True
         Else
             SubReport1.Report.DataSource = Nothing
