@@ -13,7 +13,6 @@ Public Class SectionReport1
     Dim sql As String = Nothing
     Dim i As Integer = 0
     Dim productRows As DataRow()
-    Dim subrpt6 As SectionReport
 
     Private Sub SectionReport1_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
         connectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Password='';Data Source=D:\BRISABEX\VBTesting\Files\testdb.accdb;Persist Security Info=True"
@@ -35,7 +34,6 @@ Public Class SectionReport1
             ' Also closes the connection when a Fill fails.
             oledbCnn.Close()
         End Try
-        subrpt6 = subreport
     End Sub
 
 
@@ -48,7 +46,7 @@ Public Class SectionReport1
         End If
         ' Reassigned on every row because a row with no matching products sets Report to Nothing
         ' below.
-        SubReport1.Report = subrpt6
+        SubReport1.Report = subreport
 
         If productRows.Length > 0 Then
             SubReport1.Report.DataSource = productRows
