@@ -145,7 +145,7 @@ Public Class SectionReport2
         Me.MasterReport = False
         OleDBDataSource1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Password="""";Data Source=D:\BRISABEX\VBTesting\Fi" &
     "les\testdb.accdb;Persist Security Info=True"
-        OleDBDataSource1.SQL = "select products.*" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "from products" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "where 1 = 0"
+        OleDBDataSource1.SQL = "select products.*" & vbCrLf & "from products" & vbCrLf & "where 1 = 0"
         Me.DataSource = OleDBDataSource1
         Me.PageSettings.PaperHeight = 11.0!
         Me.PageSettings.PaperWidth = 8.5!
